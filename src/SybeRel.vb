@@ -156,7 +156,7 @@ Public Class SybeRel
         End Set
     End Property
 
-    Public Property FromStoreCode() As Integer
+    Public Property FromStoreCode() As Integer Implements ITIPrint.FromStoreCode
         Get
             Return Print_FromStoreCode
         End Get
@@ -191,9 +191,9 @@ Public Class SybeRel
                 Throw ap
             End If
             StoreNode = StoreXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
-            ' StoreBrandName is used for the heading. StoreName is used only when that value is
-            ' Nothing.
-            If Not StoreNode.Attributes("StoreBrandName").Value Is Nothing Then
+            ' StoreBrandName is used for the heading. StoreName is used only when the store has no
+            ' StoreBrandName attribute.
+            If Not StoreNode.Attributes("StoreBrandName") Is Nothing Then
                 CurBrandStoreName = StoreNode.Attributes("StoreBrandName").Value
             Else
                 CurBrandStoreName = StoreNode.Attributes("StoreName").Value

@@ -3,4 +3,9 @@
 ''' </summary>
 Public Class TIPrint4SybeRel
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
 End Class
