@@ -54,8 +54,9 @@ Public Class SybeRel
     ''' </summary>
     Public Function CreatePrint() As Object Implements ITIPrint.CreatePrint
         Try
-            ' The connection is opened here and kept open, because GetDetailsInformation runs its
-            ' query on the same connection.
+            ' The connection is opened here and kept open until the print is built, because
+            ' GetDetailsInformation runs its query on the same connection; it is closed at the end,
+            ' whether the print is built or not.
             Con = Helper.GetConnection
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
@@ -80,6 +81,10 @@ Public Class SybeRel
             GetDetailsInformation()
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not Con Is Nothing Then
+                Con.Close()
+            End If
         End Try
         Return RptTI
     End Function
@@ -192,8 +197,8 @@ Public Class SybeRel
             End If
             StoreNode = StoreXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ' StoreBrandName is used for the heading. StoreName is used only when the store has no
-            ' StoreBrandName attribute.
-            If Not StoreNode.Attributes("StoreBrandName") Is Nothing Then
+            ' StoreBrandName attribute, or an empty one.
+            If Not StoreNode.Attributes("StoreBrandName") Is Nothing AndAlso StoreNode.Attributes("StoreBrandName").Value <> "" Then
                 CurBrandStoreName = StoreNode.Attributes("StoreBrandName").Value
             Else
                 CurBrandStoreName = StoreNode.Attributes("StoreName").Value

@@ -1,8 +1,10 @@
 Imports Fennoren.Shopaid.Interfaces
 Imports Fennoren.TI.Transaction
+Imports Fennoren.Web.Help
+Imports Npgsql
 Imports Xunit
 
-' The page tests change the sample data for a while, so no two tests run at once.
+' Some tests change the sample data for a while, so no two tests run at once.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class TransferInPrintTests
@@ -19,6 +21,17 @@ Public Class TransferInPrintTests
         TIPrint.FromStoreCode = fromStoreCode
         Return TIPrint.CreatePrint()
     End Function
+
+    ''' <summary>Gives store 27 this brand name; Nothing leaves it with none, as in the sample data.</summary>
+    Private Shared Sub SetBrandName(ByVal brandName As String)
+        Using Con As NpgsqlConnection = Helper.GetConnection()
+            Con.Open()
+            Using Cmd As New NpgsqlCommand("UPDATE store SET storebrandname = @brandName WHERE storecode = 27", Con)
+                Cmd.Parameters.AddWithValue("brandName", If(brandName, CObj(DBNull.Value)))
+                Assert.Equal(1, Cmd.ExecuteNonQuery())
+            End Using
+        End Using
+    End Sub
 
     <Fact>
     Public Sub PrintsTheTransferFromTheDatabase()
@@ -50,10 +63,26 @@ Public Class TransferInPrintTests
     <Fact>
     Public Sub HeadsWithTheStoreNameWhenTheStoreHasNoBrandAndLeavesBlankLinesOut()
         Dim Rpt As TIPrint4SybeRel = CreatePrint(27, 74, "2017-12-09", 5)
+        Dim Heading = "Fennoren Central Warehouse" & vbCrLf & "Plot 7, Industrial Area," & vbCrLf & "Hosur - 635126" & vbCrLf &
+                      vbCrLf & "Transfer In Copy" & vbCrLf
 
-        Assert.Equal("Fennoren Central Warehouse" & vbCrLf & "Plot 7, Industrial Area," & vbCrLf & "Hosur - 635126" & vbCrLf &
-                     vbCrLf & "Transfer In Copy" & vbCrLf, Rpt.cellStore.Text)
+        Assert.Equal(Heading, Rpt.cellStore.Text)
         Assert.Equal("Fennoren Koramangala" & vbCrLf & "12 Market Road," & vbCrLf & "Koramangala," & vbCrLf & "Bengaluru - 560034" & vbCrLf, Rpt.cellFromStore.Text)
+
+        SetBrandName("")
+        Try
+            Assert.Equal(Heading, CreatePrint(27, 74, "2017-12-09", 5).cellStore.Text)
+        Finally
+            SetBrandName(Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClosesItsConnectionWhetherThePrintIsBuiltOrNot()
+        For Attempt = 0 To New NpgsqlConnectionStringBuilder(Helper.GetConnection().ConnectionString).MaxPoolSize
+            CreatePrint(74, 27, "2017-12-08", 4)
+            Assert.Throws(Of ApplicationException)(Function() CreatePrint(74, 27, "2017-12-08", 5))
+        Next
     End Sub
 
     <Fact>
