@@ -192,8 +192,7 @@ Public Class SybeRel
                 StoreXML = New XmlDocument
                 StoreXML.LoadXml(StoreDetails)
             Else
-                Dim ap As New ApplicationException(StoreDetails & " - ssp_GetStoreDetails4PrintOut")
-                Throw ap
+                Throw New ApplicationException(StoreDetails & " - ssp_GetStoreDetails4PrintOut")
             End If
             StoreNode = StoreXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ' StoreBrandName is used for the heading. StoreName is used only when the store has no
@@ -242,8 +241,7 @@ Public Class SybeRel
                 FromStoreXML = New XmlDocument
                 FromStoreXML.LoadXml(FromStoreDetails)
             Else
-                Dim ap As New ApplicationException(FromStoreDetails & " - ssp_GetStoreDetails4PrintOut")
-                Throw ap
+                Throw New ApplicationException(FromStoreDetails & " - ssp_GetStoreDetails4PrintOut")
             End If
             ' The sending-store block is shorter: it has no e-mail, phone or TIN, and it always
             ' uses StoreName.
