@@ -20,8 +20,7 @@ Public Class ShowTI4SybeRel
             TIPrint.Mode = ""
             TIPrint.Type = "Transfer In Copy"
             TIPrint.FromStoreCode = 27
-            Dim Rpt As Object = TIPrint.CreatePrint
-            rptViewer.Report = Rpt
+            rptViewer.Report = TIPrint.CreatePrint
 
         Catch ex As Exception
             ' On any error, the viewer and toolbar are hidden and the HTML error message is shown
