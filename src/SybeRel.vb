@@ -44,8 +44,8 @@ Public Class SybeRel
     Dim FromStoreNode As XmlNode
     Dim FromStoreDetails As String
     Dim Precision As String
-    Dim Precession4Qty As String
-    Dim S As Store
+    Dim Precision4Qty As String
+    Dim CurStore As Store
 
     ''' <summary>
     ''' Builds and returns the filled TIPrint4SybeRel report. The order matters: the report object
@@ -62,9 +62,9 @@ Public Class SybeRel
                 Con.Open()
             End If
             ' The filter text is built from the store code, for example "StoreCode = 74".
-            S = New Store("StoreCode = " & Print_StoreCode, Con)
-            Precision = Helper.GetPrecision4FormatFnc(S.Precision)
-            Precession4Qty = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
+            CurStore = New Store("StoreCode = " & Print_StoreCode, Con)
+            Precision = Helper.GetPrecision4FormatFnc(CurStore.Precision)
+            Precision4Qty = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
 
             ParamTable = New Hashtable
             ' This lookup uses the key "fDate", while GetDetailsInformation builds its own table
